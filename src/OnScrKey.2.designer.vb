@@ -1,0 +1,55 @@
+Partial Class OnScrKey
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents key1 As WdicKeyButton
+    Friend WithEvents key2 As WdicKeyButton
+    Friend WithEvents key3 As WdicKeyButton
+    Friend WithEvents key4 As WdicKeyButton
+    Friend WithEvents key5 As WdicKeyButton
+    Friend WithEvents key6 As WdicKeyButton
+    Friend WithEvents key7 As WdicKeyButton
+    Friend WithEvents key8 As WdicKeyButton
+    Friend WithEvents key9 As WdicKeyButton
+    Friend WithEvents key10 As WdicKeyButton
+    Friend WithEvents key11 As WdicKeyButton
+    Friend WithEvents key12 As WdicKeyButton
+    Friend WithEvents key13 As WdicKeyButton
+    Friend WithEvents key14 As WdicKeyButton
+    Friend WithEvents key15 As WdicKeyButton
+    Friend WithEvents key16 As WdicKeyButton
+    Friend WithEvents key17 As WdicKeyButton
+    Friend WithEvents key18 As WdicKeyButton
+    Friend WithEvents key19 As WdicKeyButton
+    Friend WithEvents key20 As WdicKeyButton
+    Friend WithEvents key21 As WdicKeyButton
+    Friend WithEvents key22 As WdicKeyButton
+    Friend WithEvents key23 As WdicKeyButton
+    Friend WithEvents key24 As WdicKeyButton
+    Friend WithEvents key25 As WdicKeyButton
+    Friend WithEvents key26 As WdicKeyButton
+    Friend WithEvents key27 As WdicKeyButton
+    Friend WithEvents key28 As WdicKeyButton
+    Friend WithEvents key29 As WdicKeyButton
+    Friend WithEvents key30 As WdicKeyButton
+    Friend WithEvents key31 As WdicKeyButton
+    Friend WithEvents key32 As WdicKeyButton
+    Friend WithEvents key33 As WdicKeyButton
+    Friend WithEvents key34 As WdicKeyButton
+    Friend WithEvents key35 As WdicKeyButton
+    Friend WithEvents key36 As WdicKeyButton
+    Friend WithEvents key37 As WdicKeyButton
+    Friend WithEvents key38 As WdicKeyButton
+    Friend WithEvents key39 As WdicKeyButton
+    Friend WithEvents key40 As WdicKeyButton
+    Friend WithEvents key42 As WdicKeyButton
+    Friend WithEvents key41 As WdicKeyButton
+    Friend WithEvents key43 As WdicKeyButton
+    Friend WithEvents key44 As WdicKeyButton
+    Friend WithEvents key45 As WdicKeyButton
+    Friend WithEvents key46 As WdicKeyButton
+    Friend WithEvents key48 As WdicKeyButton
+    Friend WithEvents key49 As WdicKeyButton
+    Friend WithEvents key50 As WdicKeyButton
+    Friend WithEvents key51 As WdicKeyButton
+    Friend WithEvents key52 As WdicKeyButton
+End Class
