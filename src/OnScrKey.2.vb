@@ -5,7 +5,7 @@ Imports AlvodorEngine.SLanaStatic
 Imports ModelPhonetic
 
 
-Partial Public Class OnScrKey
+Partial Friend Class OnScrKey
     Inherits System.Windows.Forms.UserControl
 
 #Region "Events"

@@ -1,7 +1,7 @@
 Imports System.Drawing
 Imports System.Windows.Forms
 Imports ModelUtilitys
-Partial Public Class OnScrKey
+Partial Friend Class OnScrKey
     Inherits System.Windows.Forms.UserControl
 
     ''' <summary>

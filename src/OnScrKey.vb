@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports System.Drawing.Drawing2D
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public Class OnScrKey
+Partial Friend Class OnScrKey
     Inherits System.Windows.Forms.UserControl
 
     'OnScrKey overrides dispose to clean up the component list.
