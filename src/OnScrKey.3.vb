@@ -141,11 +141,11 @@ Partial Friend Class OnScrKey
     End Sub
 
     ''' <summary>
-    ''' Set only by a mouse click, so the SelectedIndex assignments in VisibleChanged do not
-    ''' overwrite lastIndex.
+    ''' Set only by the mouse, a click or the opening of the list, so the SelectedIndex assignments
+    ''' in VisibleChanged do not overwrite lastIndex.
     ''' </summary>
     Private miClick As Boolean = False
-    Private Sub ComboBox1_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles ComboBox1.MouseClick
+    Private Sub ComboBox1_MouseClick(sender As Object, e As System.EventArgs) Handles ComboBox1.MouseClick, ComboBox1.DropDown
         miClick = True
     End Sub
 
