@@ -152,7 +152,7 @@ Partial Friend Class OnScrKey
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
 
-        ' Only a selection preceded by a mouse click resets the keys and is remembered; the flag
+        ' Only a selection made with the mouse resets the keys and is remembered; the flag
         ' is cleared so the next programmatic change is ignored.
         If miClick Then
             miClick = False
