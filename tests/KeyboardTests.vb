@@ -1,5 +1,3 @@
-Imports writertool
-
 Public Class KeyboardTests
     Inherits TestState
 

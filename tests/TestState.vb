@@ -1,5 +1,3 @@
-Imports writertool
-
 ''' <summary>
 ''' The program keeps its state in modules, default form instances and its settings file; each
 ''' test starts from the settings' defaults with no form open.

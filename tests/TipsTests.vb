@@ -1,5 +1,3 @@
-Imports writertool
-
 Public Class TipsTests
     Inherits TestState
 
@@ -40,6 +38,7 @@ Public Class TipsTests
         tips.lblSinglish.Text = "amma"
         tips.UserTyping("amma")
 
+        tips.getList(0, False)
         tips.getList(3, False)
         Assert.Equal("amma", tips.lblSinglish.Text)
         Assert.Equal(2, tips.lstSuggest.Items.Count)
