@@ -74,14 +74,14 @@ Public Class KeyboardTests
     End Sub
 
     <Theory>
-    <InlineData("English Keyboard", "English Keyboard")>
-    <InlineData("Sinhala Keyboard", "Tamil Keyboard")>
-    Public Sub AKeyboardTheLanguageLacksGivesTheRememberedOneElseTheFirst(remembered As String, shown As String)
+    <InlineData("English Keyboard", "a")>
+    <InlineData("Sinhala Keyboard", "அ")>
+    Public Sub AKeyboardTheLanguageLacksGivesTheRememberedOneElseTheFirst(remembered As String, aKey As String)
         ONScrLanguage.SelKeyBoardType = remembered
         ONScrLanguage.LanguageKeyLayout("Sinhala Keyboard", ModelUtilitys.Utilitys.nlanguages.Tamil, "Normal")
 
         Assert.Equal({"Tamil Keyboard", "English Keyboard"}, ONScrLanguage.nkeyBoardType)
-        Assert.Equal(If(shown = "Tamil Keyboard", "அ", "a"), ONScrLanguage.nkey(39))
+        Assert.Equal(aKey, ONScrLanguage.nkey(39))
     End Sub
 
 End Class

@@ -2,18 +2,18 @@ Public Class TypingTests
     Inherits TestState
 
     <Theory>
-    <InlineData("Sinhala", "ම", "amm", 2)>
-    <InlineData("Tamil", "ம", "amm", 1)>
-    <InlineData("English", "m", "amm", 0)>
-    Public Sub ALetterAppendsItsSpellingAndUpdatesTheTips(language As String, key As String, typed As String, listed As Integer)
+    <InlineData("Sinhala", "ම", 2)>
+    <InlineData("Tamil", "ம", 1)>
+    <InlineData("English", "m", 0)>
+    Public Sub ALetterAppendsItsSpellingAndUpdatesTheTips(language As String, key As String, listed As Integer)
         toolSetting.toolCurrentLanguage = language
         OpenKeyboard()
         nMover.KeyTypeText = "am"
 
         Forms.frmOSK.sendMyOSK(key)
 
-        Assert.Equal(typed, nMover.KeyTypeText)
-        Assert.Equal(typed, Forms.TipsViewr.lblSinglish.Text)
+        Assert.Equal("amm", nMover.KeyTypeText)
+        Assert.Equal("amm", Forms.TipsViewr.lblSinglish.Text)
         Assert.Equal(listed, Forms.TipsViewr.lstSuggest.Items.Count)
     End Sub
 
