@@ -67,7 +67,7 @@ Partial Class TipsViewr
         Me.lstSuggest.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstSuggest.ForeColor = System.Drawing.Color.White
         Me.lstSuggest.FormattingEnabled = True
-        Me.lstSuggest.ItemHeight = 16
+        Me.lstSuggest.ItemHeight = 31
         Me.lstSuggest.Location = New System.Drawing.Point(3, 39)
         Me.lstSuggest.Name = "lstSuggest"
         Me.lstSuggest.Size = New System.Drawing.Size(294, 80)

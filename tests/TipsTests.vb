@@ -33,6 +33,18 @@ Public Class TipsTests
     End Sub
 
     <Fact>
+    Public Sub EachSinhalaAndTamilEntryFitsTheRowItIsDrawnIn()
+        Dim tips As TipsViewr = Forms.TipsViewr
+        For Each language As String In {"Sinhala", "Tamil"}
+            toolSetting.toolCurrentLanguage = language
+            tips.UserTyping("a")
+            For Each entry As String In tips.lstSuggest.Items
+                Assert.InRange(TextRenderer.MeasureText(entry, tips.lstSuggest.Font).Height, 1, tips.lstSuggest.ItemHeight)
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub GetListDoesNothingForAnIndexWithNoEntry()
         Dim tips As TipsViewr = Forms.TipsViewr
         tips.lblSinglish.Text = "amma"
