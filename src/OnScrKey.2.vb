@@ -271,7 +271,7 @@ Partial Friend Class OnScrKey
 
     Private Sub key36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key36.Click
         X = key36.Text
-        RaiseEvent osk3(X)
+        RaiseEvent osk36(X)
     End Sub
 
     Private Sub key37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key37.Click

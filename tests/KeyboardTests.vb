@@ -65,6 +65,16 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
+    Public Sub TheThirtySixthKeyRaisesItsOwnEvent()
+        Dim keyboard As OnScrKey = OpenKeyboard()
+        Dim sent As String = Nothing
+        AddHandler keyboard.osk36, Sub(code) sent = code
+
+        keyboard.key36.PerformClick()
+        Assert.Equal(keyboard.key36.Text, sent)
+    End Sub
+
+    <Fact>
     Public Sub ASelectionMadeByTheProgramIsNotKept()
         Dim keyboard As OnScrKey = OpenKeyboard()
         keyboard.ComboBox1.SelectedIndex = 1
