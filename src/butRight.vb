@@ -30,7 +30,8 @@ Partial Public Class butRight
     End Sub
 
     Private Sub butRight_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This sets only the image; mnuUp stays True.
+        ' Right_lock shows while mnuUp is False, so the first click shows Right_unlock.
         Me.BackgroundImage = My.Resources.Right_lock()
+        mnuUp = False
     End Sub
 End Class

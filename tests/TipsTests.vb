@@ -17,6 +17,17 @@ Public Class TipsTests
     End Sub
 
     <Fact>
+    Public Sub TheLockButtonShowsItsOtherImageOnTheFirstClick()
+        Dim button As New butRight()
+        Dim form As New Form()
+        form.Controls.Add(button)
+        form.Show()
+
+        button.ButtonClick()
+        Assert.True(button.ButtonON)
+    End Sub
+
+    <Fact>
     Public Sub UserTypingListsThePrefixMatchesUpToTheMaximum()
         Dim tips As TipsViewr = Forms.TipsViewr
 
