@@ -126,13 +126,13 @@ Partial Friend Class OnScrKey
 
 
         ' Checks that the remembered index still fits the rebuilt list; otherwise the first layout
-        ' is selected and stored as the current type.
+        ' is selected and stored as the current type. An empty list selects nothing.
         If (ComboBox1.Items.Count > 0) And (ComboBox1.Items.Count - 1 >= ONScrLanguage.lastIndex) Then
             ComboBox1.SelectedIndex = ONScrLanguage.lastIndex
             ' Selected layout name is published to ONScrLanguage as well as shown in the selector.
             ONScrLanguage.SelKeyBoardType = CType(ComboBox1.Items(ONScrLanguage.lastIndex), String)
 
-        Else
+        ElseIf ComboBox1.Items.Count > 0 Then
             ComboBox1.SelectedIndex = 0
             ONScrLanguage.SelKeyBoardType = CType(ComboBox1.Items(0), String)
 
