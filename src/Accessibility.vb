@@ -207,6 +207,9 @@ Module Accessibility
         Next
         ' A count of 0 gives ReDim FormControls(-1), which is an empty array.
         ReDim FormControls(lngCount - 1)
+        ' With no child named like the title the call fails, and the cleared count gives an empty
+        ' array rather than the first call's count.
+        lngObjs = 0
         apiAccessibleChildren(pAccessProj, 0, lngCount, FormControls, lngObjs)
         ReDim AccessObjects(lngObjs - 1)
         For i3 = 0 To lngObjs - 1
@@ -256,11 +259,11 @@ Module Accessibility
         Dim strTemp As String
         Dim lngTest As Integer
         strTemp = ""
-        ' create a buffer to hold the name of the window
+        ' create a buffer to hold the class name of the window
         strTemp = strTemp.PadLeft(260)
-        ' get the name of the window
-        lngTest = apiGetWindowText(hwnd, strTemp, 260)
-        ' return the name of the window
+        ' get the class name of the window
+        lngTest = apiGetClassName(hwnd, strTemp, 260)
+        ' return the class name of the window
         strTemp = strTemp.Substring(0, lngTest)
         Return strTemp
     End Function
