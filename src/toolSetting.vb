@@ -72,7 +72,6 @@ Module toolSetting
 
         If (Not System.IO.File.Exists(xmlPaths)) Then
             SaveSetting()
-            Exit Sub
         End If
 
         Dim objXmlStream As System.IO.FileStream = Nothing
@@ -81,28 +80,31 @@ Module toolSetting
         Dim nodCounter As Integer
 
         objXmlStream = New System.IO.FileStream(xmlPaths, System.IO.FileMode.Open, System.IO.FileAccess.Read)
-        objXmlDocument = New System.Xml.XmlDataDocument()
-        ' With no resolver, external resources such as a DTD are not fetched during loading.
-        objXmlDocument.XmlResolver = Nothing
-        objXmlDocument.Load(objXmlStream)
-        objXmlNodeList = Nothing
-        objXmlNodeList = objXmlDocument.GetElementsByTagName("setting")
-        ' Only the first setting element is read.
-        For nodCounter = 0 To 0
-            ' Text is converted implicitly to each field's type, so a value like "abc" for a flag
-            ' or number throws InvalidCastException. Having fewer than nine children also throws.
-            startWithOSstart = objXmlNodeList.Item(nodCounter).ChildNodes.Item(0).InnerText.Trim()
-            guiLockOnPlace = objXmlNodeList.Item(nodCounter).ChildNodes.Item(1).InnerText.Trim()
-            guiOnTopWindows = objXmlNodeList.Item(nodCounter).ChildNodes.Item(2).InnerText.Trim()
-            toolUseSinhalaFMFont = objXmlNodeList.Item(nodCounter).ChildNodes.Item(3).InnerText.Trim()
-            toolSuggestListOff = objXmlNodeList.Item(nodCounter).ChildNodes.Item(4).InnerText.Trim()
-            toolCurrentLanguage = objXmlNodeList.Item(nodCounter).ChildNodes.Item(5).InnerText.Trim()
-            toolMaxSuggestList = objXmlNodeList.Item(nodCounter).ChildNodes.Item(6).InnerText.Trim()
-            toolKeysCaptureSpeed = objXmlNodeList.Item(nodCounter).ChildNodes.Item(7).InnerText.Trim()
-            guiShowSystemTray = objXmlNodeList.Item(nodCounter).ChildNodes.Item(8).InnerText.Trim()
+        Try
+            objXmlDocument = New System.Xml.XmlDataDocument()
+            ' With no resolver, external resources such as a DTD are not fetched during loading.
+            objXmlDocument.XmlResolver = Nothing
+            objXmlDocument.Load(objXmlStream)
+            objXmlNodeList = Nothing
+            objXmlNodeList = objXmlDocument.GetElementsByTagName("setting")
+            ' Only the first setting element is read.
+            For nodCounter = 0 To 0
+                ' Text is converted implicitly to each field's type, so a value like "abc" for a flag
+                ' or number throws InvalidCastException. Having fewer than nine children also throws.
+                startWithOSstart = objXmlNodeList.Item(nodCounter).ChildNodes.Item(0).InnerText.Trim()
+                guiLockOnPlace = objXmlNodeList.Item(nodCounter).ChildNodes.Item(1).InnerText.Trim()
+                guiOnTopWindows = objXmlNodeList.Item(nodCounter).ChildNodes.Item(2).InnerText.Trim()
+                toolUseSinhalaFMFont = objXmlNodeList.Item(nodCounter).ChildNodes.Item(3).InnerText.Trim()
+                toolSuggestListOff = objXmlNodeList.Item(nodCounter).ChildNodes.Item(4).InnerText.Trim()
+                toolCurrentLanguage = objXmlNodeList.Item(nodCounter).ChildNodes.Item(5).InnerText.Trim()
+                toolMaxSuggestList = objXmlNodeList.Item(nodCounter).ChildNodes.Item(6).InnerText.Trim()
+                toolKeysCaptureSpeed = objXmlNodeList.Item(nodCounter).ChildNodes.Item(7).InnerText.Trim()
+                guiShowSystemTray = objXmlNodeList.Item(nodCounter).ChildNodes.Item(8).InnerText.Trim()
 
-        Next
-        objXmlStream.Close()
+            Next
+        Finally
+            objXmlStream.Close()
+        End Try
         If (startWithOSstart) Then
             ' The path is quoted so that a directory containing spaces still starts as one
             ' command.
