@@ -14,10 +14,10 @@ Partial Friend Class OnScrKey
 
     ''' <summary>
     ''' Character keys send their current label, so what they send follows the layout that
-    ''' SetKeybord last applied. X is shared by all keys and is overwritten on every click.
+    ''' SetKeybord last applied. keyText is shared by all keys and is overwritten on every click.
     ''' </summary>
     Private Sub key1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key1.Click
-        X = key1.Text
+        keyText = key1.Text
         ' ~ has a meaning of its own in SendKeys-style strings, the same syntax as the
         ' {Backspace}, {Tab} and {Enter} codes sent elsewhere. Wrapping it in braces sends it as a
         ' literal character.
@@ -25,7 +25,7 @@ Partial Friend Class OnScrKey
 
             RaiseEvent osk1("{~}")
         Else
-            RaiseEvent osk1(X)
+            RaiseEvent osk1(keyText)
         End If
 
     End Sub
@@ -49,8 +49,8 @@ Partial Friend Class OnScrKey
         KeyCommand("Normal")
     End Sub
     Private Sub key2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key2.Click
-        X = key2.Text
-        RaiseEvent osk2(X)
+        keyText = key2.Text
+        RaiseEvent osk2(keyText)
     End Sub
 
     Private Sub key14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key14.Click
@@ -64,39 +64,39 @@ Partial Friend Class OnScrKey
 
 
     Private Sub key3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key3.Click
-        X = key3.Text
-        RaiseEvent osk3(X)
+        keyText = key3.Text
+        RaiseEvent osk3(keyText)
     End Sub
 
     Private Sub key4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key4.Click
-        X = key4.Text
-        RaiseEvent osk4(X)
+        keyText = key4.Text
+        RaiseEvent osk4(keyText)
     End Sub
 
     Private Sub key5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key5.Click
-        X = key5.Text
-        RaiseEvent osk5(X)
+        keyText = key5.Text
+        RaiseEvent osk5(keyText)
     End Sub
 
     Private Sub key6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key6.Click
-        X = key6.Text
+        keyText = key6.Text
         ' % is escaped in braces for the same reason as ~.
         If key6.Text = "%" Then
             RaiseEvent osk6("{%}")
         Else
-            RaiseEvent osk6(X)
+            RaiseEvent osk6(keyText)
         End If
 
     End Sub
 
     Private Sub key7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key7.Click
-        X = key7.Text
+        keyText = key7.Text
         If key7.Text = "^" Then
             ' ^ is escaped in braces for the same reason as ~.
             RaiseEvent osk7("{^}")
 
         Else
-            RaiseEvent osk7(X)
+            RaiseEvent osk7(keyText)
         End If
 
     End Sub
@@ -105,43 +105,43 @@ Partial Friend Class OnScrKey
         ' A Windows Forms label shows "&&" as a single "&", because a lone & marks a mnemonic. The
         ' doubled form is turned back into one "&" before sending.
         If key8.Text = "&&" Then
-            X = "&"
+            keyText = "&"
         Else
-            X = key8.Text
+            keyText = key8.Text
         End If
 
-        RaiseEvent osk8(X)
+        RaiseEvent osk8(keyText)
     End Sub
 
     Private Sub key9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key9.Click
-        X = key9.Text
-        RaiseEvent osk9(X)
+        keyText = key9.Text
+        RaiseEvent osk9(keyText)
     End Sub
 
     Private Sub key10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key10.Click
-        X = key10.Text
+        keyText = key10.Text
         ' ( is escaped in braces for the same reason as ~.
         If key10.Text = "(" Then
             RaiseEvent osk10("{(}")
         Else
-            RaiseEvent osk10(X)
+            RaiseEvent osk10(keyText)
         End If
 
 
     End Sub
 
     Private Sub key11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key11.Click
-        X = key11.Text
+        keyText = key11.Text
         If key11.Text = ")" Then
             RaiseEvent osk11("{)}")
         Else
-            RaiseEvent osk11(X)
+            RaiseEvent osk11(keyText)
         End If
     End Sub
 
     Private Sub key12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key12.Click
-        X = key12.Text
-        RaiseEvent osk12(X)
+        keyText = key12.Text
+        RaiseEvent osk12(keyText)
     End Sub
 
     Private Sub key13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key13.Click
@@ -149,86 +149,86 @@ Partial Friend Class OnScrKey
         If key13.Text = "+" Then
             RaiseEvent osk13("{+}")
         Else
-            X = key13.Text
-            RaiseEvent osk13(X)
+            keyText = key13.Text
+            RaiseEvent osk13(keyText)
         End If
     End Sub
 
 
     Private Sub key15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key15.Click
-        X = key15.Text
-        RaiseEvent osk15(X)
+        keyText = key15.Text
+        RaiseEvent osk15(keyText)
     End Sub
 
     Private Sub key16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key16.Click
-        X = key16.Text
+        keyText = key16.Text
         ' A closing brace is sent as "{}}": braces around the brace itself.
         If key16.Text = "}" Then
             RaiseEvent osk16("{}}")
         Else
-            RaiseEvent osk16(X)
+            RaiseEvent osk16(keyText)
         End If
 
     End Sub
 
     Private Sub key17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key17.Click
-        X = key17.Text
+        keyText = key17.Text
         ' An opening brace is sent as "{{}".
         If key17.Text = "{" Then
             RaiseEvent osk17("{{}")
         Else
-            RaiseEvent osk17(X)
+            RaiseEvent osk17(keyText)
         End If
     End Sub
 
     Private Sub key18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key18.Click
-        X = key18.Text
-        RaiseEvent osk18(X)
+        keyText = key18.Text
+        RaiseEvent osk18(keyText)
     End Sub
 
     Private Sub key19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key19.Click
-        X = key19.Text
-        RaiseEvent osk19(X)
+        keyText = key19.Text
+        RaiseEvent osk19(keyText)
     End Sub
 
     Private Sub key20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key20.Click
-        X = key20.Text
-        RaiseEvent osk20(X)
+        keyText = key20.Text
+        RaiseEvent osk20(keyText)
     End Sub
 
     Private Sub key21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key21.Click
-        X = key21.Text
-        RaiseEvent osk21(X)
+        keyText = key21.Text
+        RaiseEvent osk21(keyText)
     End Sub
 
     Private Sub key22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key22.Click
-        X = key22.Text
-        RaiseEvent osk22(X)
+        keyText = key22.Text
+        RaiseEvent osk22(keyText)
     End Sub
 
     Private Sub key23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key23.Click
-        X = key23.Text
-        RaiseEvent osk23(X)
+        keyText = key23.Text
+        RaiseEvent osk23(keyText)
     End Sub
 
     Private Sub key24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key24.Click
-        X = key24.Text
-        RaiseEvent osk24(X)
+        keyText = key24.Text
+        RaiseEvent osk24(keyText)
     End Sub
 
     Private Sub key25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key25.Click
-        X = key25.Text
-        RaiseEvent osk25(X)
+        keyText = key25.Text
+        RaiseEvent osk25(keyText)
     End Sub
 
     Private Sub key26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key26.Click
-        X = key26.Text
-        RaiseEvent osk26(X)
+        keyText = key26.Text
+        RaiseEvent osk26(keyText)
     End Sub
 
     Private Sub key27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key27.Click
-        X = key27.Text
-        RaiseEvent osk27(X)
+        keyText = key27.Text
+        RaiseEvent osk27(keyText)
     End Sub
 
     Private Sub key28_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key28.Click
@@ -240,58 +240,58 @@ Partial Friend Class OnScrKey
     End Sub
 
     Private Sub key30_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key30.Click
-        X = key30.Text
-        RaiseEvent osk30(X)
+        keyText = key30.Text
+        RaiseEvent osk30(keyText)
     End Sub
 
     Private Sub key31_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key31.Click
-        X = key31.Text
-        RaiseEvent osk31(X)
+        keyText = key31.Text
+        RaiseEvent osk31(keyText)
     End Sub
 
     Private Sub key32_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key32.Click
-        X = key32.Text
-        RaiseEvent osk32(X)
+        keyText = key32.Text
+        RaiseEvent osk32(keyText)
     End Sub
 
     Private Sub key33_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key33.Click
-        X = key33.Text
-        RaiseEvent osk33(X)
+        keyText = key33.Text
+        RaiseEvent osk33(keyText)
     End Sub
 
     Private Sub key34_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key34.Click
-        X = key34.Text
-        RaiseEvent osk34(X)
+        keyText = key34.Text
+        RaiseEvent osk34(keyText)
     End Sub
 
     Private Sub key35_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key35.Click
-        X = key35.Text
-        RaiseEvent osk35(X)
+        keyText = key35.Text
+        RaiseEvent osk35(keyText)
     End Sub
 
     Private Sub key36_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key36.Click
-        X = key36.Text
-        RaiseEvent osk36(X)
+        keyText = key36.Text
+        RaiseEvent osk36(keyText)
     End Sub
 
     Private Sub key37_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key37.Click
-        X = key37.Text
-        RaiseEvent osk37(X)
+        keyText = key37.Text
+        RaiseEvent osk37(keyText)
     End Sub
 
     Private Sub key38_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key38.Click
-        X = key38.Text
-        RaiseEvent osk38(X)
+        keyText = key38.Text
+        RaiseEvent osk38(keyText)
     End Sub
 
     Private Sub key39_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key39.Click
-        X = key39.Text
-        RaiseEvent osk39(X)
+        keyText = key39.Text
+        RaiseEvent osk39(keyText)
     End Sub
 
     Private Sub key40_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key40.Click
-        X = key40.Text
-        RaiseEvent osk40(X)
+        keyText = key40.Text
+        RaiseEvent osk40(keyText)
     End Sub
 
     Private Sub key41_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key41.Click
@@ -304,54 +304,54 @@ Partial Friend Class OnScrKey
     End Sub
 
     Private Sub key43_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key43.Click
-        X = key43.Text
-        RaiseEvent osk43(X)
+        keyText = key43.Text
+        RaiseEvent osk43(keyText)
     End Sub
 
     Private Sub key44_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key44.Click
-        X = key44.Text
-        RaiseEvent osk44(X)
+        keyText = key44.Text
+        RaiseEvent osk44(keyText)
     End Sub
 
     Private Sub key45_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key45.Click
-        X = key45.Text
-        RaiseEvent osk45(X)
+        keyText = key45.Text
+        RaiseEvent osk45(keyText)
     End Sub
 
     Private Sub key46_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key46.Click
 
-        X = key46.Text
-        RaiseEvent osk46(X)
+        keyText = key46.Text
+        RaiseEvent osk46(keyText)
     End Sub
 
     Private Sub key47_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key47.Click
-        X = key47.Text
-        RaiseEvent osk47(X)
+        keyText = key47.Text
+        RaiseEvent osk47(keyText)
     End Sub
 
     Private Sub key48_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key48.Click
-        X = key48.Text
-        RaiseEvent osk48(X)
+        keyText = key48.Text
+        RaiseEvent osk48(keyText)
     End Sub
 
     Private Sub key49_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key49.Click
-        X = key49.Text
-        RaiseEvent osk49(X)
+        keyText = key49.Text
+        RaiseEvent osk49(keyText)
     End Sub
 
     Private Sub key50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key50.Click
-        X = key50.Text
-        RaiseEvent osk50(X)
+        keyText = key50.Text
+        RaiseEvent osk50(keyText)
     End Sub
 
     Private Sub key51_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key51.Click
-        X = key51.Text
-        RaiseEvent osk51(X)
+        keyText = key51.Text
+        RaiseEvent osk51(keyText)
     End Sub
 
     Private Sub key52_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key52.Click
-        X = key52.Text
-        RaiseEvent osk52(X)
+        keyText = key52.Text
+        RaiseEvent osk52(keyText)
     End Sub
 
     Private Sub key53_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles key53.Click

@@ -79,7 +79,7 @@ Partial Friend Class OnScrKey
 
 #End Region
 
-    Private X As String = ""
+    Private keyText As String = ""
 
     Public Sub New()
         InitializeComponent()
