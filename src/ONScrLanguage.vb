@@ -4,7 +4,7 @@
 ''' </summary>
 Module ONScrLanguage
 
-    Public MyFirstLanguage1 As ModelUtilitys.Utilitys.nlanguages = ModelUtilitys.Utilitys.nlanguages.Sinhala
+    Public MyFirstLanguage As ModelUtilitys.Utilitys.nlanguages = ModelUtilitys.Utilitys.nlanguages.Sinhala
     Public nkey(60) As String
     Public nkeyBoardType() As String
     ''' <summary>

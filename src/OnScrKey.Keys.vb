@@ -33,17 +33,17 @@ Partial Friend Class OnScrKey
     ''' Picks the layout language from the tool setting, then applies the Normal layout so the keys
     ''' get their labels.
     ''' </summary>
-    Private Sub UserControl1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OnScrKey_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RbNone.Checked = True
         RaiseEvent OntopOk(True)
-        ' If the setting is none of the three names, MyFirstLanguage1 keeps whatever value it
+        ' If the setting is none of the three names, MyFirstLanguage keeps whatever value it
         ' already had.
         If toolSetting.toolCurrentLanguage = "Sinhala" Then
-            MyFirstLanguage1 = nlanguages.si
+            MyFirstLanguage = nlanguages.si
         ElseIf toolSetting.toolCurrentLanguage = "English" Then
-            MyFirstLanguage1 = nlanguages.En
+            MyFirstLanguage = nlanguages.En
         ElseIf toolSetting.toolCurrentLanguage = "Tamil" Then
-            MyFirstLanguage1 = nlanguages.Ta
+            MyFirstLanguage = nlanguages.Ta
         End If
         ' Until this runs, no nkey layout has been applied to the key labels.
         KeyCommand("Normal")
@@ -459,7 +459,7 @@ Partial Friend Class OnScrKey
             Case "Shift"
                 If Not nKeyShiftOn Then
                     ' The layout is loaded before SetKeybord, which copies nkey onto the keys.
-                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "Shift")
+                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "Shift")
                     SetKeybord()
 
                     nKeyShiftOn = True
@@ -471,7 +471,7 @@ Partial Friend Class OnScrKey
 
                 Else
 
-                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "Normal")
+                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "Normal")
                     SetKeybord()
 
                     nKeyShiftOn = False
@@ -482,7 +482,7 @@ Partial Friend Class OnScrKey
                 End If
             Case "Caps Lock"
                 If Not nKeyCapsLock Then
-                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "Caps Lock")
+                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "Caps Lock")
                     ' Here the flags are set before SetKeybord; SetKeybord does not read them, so
                     ' this order gives the same result.
                     nKeyCapsLock = True
@@ -497,7 +497,7 @@ Partial Friend Class OnScrKey
                     nKeyShiftOn = False
                     nKeyAltGROn = False
                     nKeyCtrlGROn = False
-                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "Normal")
+                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "Normal")
                     SetKeybord()
                     GuiActiveBut()
                 End If
@@ -508,7 +508,7 @@ Partial Friend Class OnScrKey
                 nKeyCapsLock = False
                 nKeyAltGROn = False
                 nKeyCtrlGROn = False
-                LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "Normal")
+                LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "Normal")
                 SetKeybord()
                 GuiActiveBut()
 
@@ -520,14 +520,14 @@ Partial Friend Class OnScrKey
                     nKeyCapsLock = False
                     nKeyCtrlGROn = False
 
-                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "AltGR")
+                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "AltGR")
                     SetKeybord()
                     GuiActiveBut()
 
                 Else
 
 
-                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage1, "Normal")
+                    LanguageKeyLayout(ComboBox1.Text, MyFirstLanguage, "Normal")
                     SetKeybord()
 
                     nKeyCtrlGROn = False

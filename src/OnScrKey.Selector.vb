@@ -84,13 +84,13 @@ Partial Friend Class OnScrKey
     Public Sub New()
         InitializeComponent()
 
-        ' A language other than these three leaves MyFirstLanguage1 unchanged.
+        ' A language other than these three leaves MyFirstLanguage unchanged.
         If toolSetting.toolCurrentLanguage = "Sinhala" Then
-            ONScrLanguage.MyFirstLanguage1 = ModelUtilitys.Utilitys.nlanguages.Sinhala
+            ONScrLanguage.MyFirstLanguage = ModelUtilitys.Utilitys.nlanguages.Sinhala
         ElseIf toolSetting.toolCurrentLanguage = "English" Then
-            ONScrLanguage.MyFirstLanguage1 = ModelUtilitys.Utilitys.nlanguages.English
+            ONScrLanguage.MyFirstLanguage = ModelUtilitys.Utilitys.nlanguages.English
         ElseIf toolSetting.toolCurrentLanguage = "Tamil" Then
-            ONScrLanguage.MyFirstLanguage1 = ModelUtilitys.Utilitys.nlanguages.Tamil
+            ONScrLanguage.MyFirstLanguage = ModelUtilitys.Utilitys.nlanguages.Tamil
         End If
 
         ' Starts with the unshifted key set.

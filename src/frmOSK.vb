@@ -117,9 +117,9 @@ Public Class frmOSK
                     End If
                     ' The text converted for the selected first language is appended; for any
                     ' other language the code is appended as typed.
-                    If ONScrLanguage.MyFirstLanguage1 = ModelUtilitys.Utilitys.nlanguages.Sinhala Then
+                    If ONScrLanguage.MyFirstLanguage = ModelUtilitys.Utilitys.nlanguages.Sinhala Then
                         nMover.KeyTypeText += nMover.Weng.startSinhalaText(nSCode)
-                    ElseIf ONScrLanguage.MyFirstLanguage1 = ModelUtilitys.Utilitys.nlanguages.Tamil Then
+                    ElseIf ONScrLanguage.MyFirstLanguage = ModelUtilitys.Utilitys.nlanguages.Tamil Then
                         nMover.KeyTypeText += nMover.Weng.startTamilText(nSCode)
                     Else
                         nMover.KeyTypeText += (nSCode)
@@ -377,6 +377,6 @@ Public Class frmOSK
     End Sub
 
     Private Sub frmOSK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ONScrLanguage.LanguageKeyLayout("Sinhala Keyboard", ONScrLanguage.MyFirstLanguage1, "Normal")
+        ONScrLanguage.LanguageKeyLayout("Sinhala Keyboard", ONScrLanguage.MyFirstLanguage, "Normal")
     End Sub
 End Class
