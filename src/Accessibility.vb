@@ -103,7 +103,7 @@ Module Accessibility
     Private Declare Function apiGetDesktopWindow Lib "user32" Alias "GetDesktopWindow" () As Integer
 #End Region
 
-    Private IID_IAcce As System.Guid
+    Private IID_IAccessible As System.Guid
     Private IID_IDispatch As System.Guid
 
     ''' <summary>
@@ -172,10 +172,10 @@ Module Accessibility
         Dim FormControls() As IAccessible = Nothing
         Dim frmText As String
 
-        Dim i2 As Integer
-        Dim K2 As Integer
-        Dim A2 As Integer
-        Dim b2 As Integer
+        Dim left As Integer
+        Dim top As Integer
+        Dim width As Integer
+        Dim height As Integer
         Dim i3 As Integer
 
         ' get the name of the form from the window handle 
@@ -183,7 +183,7 @@ Module Accessibility
         ' if the name returned is nothing then exit
         If frmText = "" Then Return Nothing
         ' get the accessible object from the window handle
-        apiAccessibleObjectFromWindow(hwnd, OBJID_WINDOW, IID_IAcce, pAccessForm)
+        apiAccessibleObjectFromWindow(hwnd, OBJID_WINDOW, IID_IAccessible, pAccessForm)
         ' get the number of child windows associated with the form
         lngCount = pAccessForm.accChildCount
         ' get all children of the form
@@ -200,10 +200,10 @@ Module Accessibility
             End If
             ' The outputs come back as left, top, width, height, the same order DrawRectangle
             ' takes.
-            FormChildren(i).accLocation(i2, K2, A2, b2)
+            FormChildren(i).accLocation(left, top, width, height)
 
-            DrawRectangle(i2, K2, A2, b2)
-            Debug.WriteLine(i2.ToString & "," & K2.ToString & "," & A2.ToString & "," & b2.ToString)
+            DrawRectangle(left, top, width, height)
+            Debug.WriteLine(left.ToString & "," & top.ToString & "," & width.ToString & "," & height.ToString)
         Next
         ' A count of 0 gives ReDim FormControls(-1), which is an empty array.
         ReDim FormControls(lngCount - 1)
