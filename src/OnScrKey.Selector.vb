@@ -112,13 +112,13 @@ Partial Friend Class OnScrKey
             ' the selector position.
             If ONScrLanguage.nkeyBoardType(index) Is Nothing Then
             Else
-                ComboBox1.Items.Add(ONScrLanguage.nkeyBoardType(index).ToString())
+                ComboBox1.Items.Add(ONScrLanguage.nkeyBoardType(index))
 
             End If
         Next
 
         ' With exactly one layout there is nothing to choose, so the selector is hidden.
-        If ((ComboBox1.Items.Count = 1)) Then
+        If ComboBox1.Items.Count = 1 Then
             Me.ComboBox1.Visible = False
         Else
             Me.ComboBox1.Visible = True

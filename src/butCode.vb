@@ -3,15 +3,7 @@ Partial Public Class butCode
     Dim uniOn As Boolean = True
     Public Property ButtonON() As Boolean
         Get
-            Dim uni As Boolean = False
-
-            If uniOn = True Then
-                uni = False
-            Else
-                uni = True
-            End If
-
-            Return uni
+            Return Not uniOn
         End Get
         Set(ByVal value As Boolean)
             ' ButtonClick flips the flag at once and the getter inverts it, so the getter returns

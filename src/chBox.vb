@@ -4,15 +4,7 @@ Partial Public Class chBox
 
     Public Property ButtonON() As Boolean
         Get
-            Dim uni As Boolean = False
-
-            If chOn = True Then
-                uni = False
-            Else
-                uni = True
-            End If
-
-            Return uni
+            Return Not chOn
         End Get
         Set(ByVal value As Boolean)
             ' ButtonClick flips the flag at once and the getter inverts it, so the getter returns

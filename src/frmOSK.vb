@@ -105,7 +105,7 @@ Public Class frmOSK
                         TipsViewr.lblSinglish.Text = ""
                         Return
                     ElseIf cnt > 0 Then
-                        nMover.KeyTypeText = nMover.KeyTypeText.ToString.Remove(cnt - 1)
+                        nMover.KeyTypeText = nMover.KeyTypeText.Remove(cnt - 1)
                     End If
                     ' On Backspace only the label is updated; UserTyping is not called here.
                     TipsViewr.lblSinglish.Text = nMover.KeyTypeText
@@ -122,7 +122,7 @@ Public Class frmOSK
                     ElseIf ONScrLanguage.MyFirstLanguage = ModelUtilitys.Utilitys.nlanguages.Tamil Then
                         nMover.KeyTypeText += nMover.Weng.startTamilText(nSCode)
                     Else
-                        nMover.KeyTypeText += (nSCode)
+                        nMover.KeyTypeText += nSCode
                     End If
                     TipsViewr.lblSinglish.Text = nMover.KeyTypeText
                     TipsViewr.UserTyping(nMover.KeyTypeText)

@@ -3,9 +3,6 @@ Module modInputTool
     Public Sub UserInput(ByVal ikey As Integer)
         ' The key code is joined as decimal text, so 65 shows as "65 type".
         TipsViewr.Text = ikey & " type"
-        Dim Key As Integer
-
-        Key = ikey
     End Sub
 
 End Module

@@ -43,7 +43,7 @@ Module toolSetting
         End If
         Dim setting As New System.Xml.XmlWriterSettings
         setting.Indent = True
-        setting.IndentChars = ("    ")
+        setting.IndentChars = "    "
         ' Create replaces any existing file, so every save rewrites all settings.
         Dim writer As System.Xml.XmlWriter = System.Xml.XmlWriter.Create(xmlPaths, setting)
         Using (writer)
@@ -85,7 +85,6 @@ Module toolSetting
             ' With no resolver, external resources such as a DTD are not fetched during loading.
             objXmlDocument.XmlResolver = Nothing
             objXmlDocument.Load(objXmlStream)
-            objXmlNodeList = Nothing
             objXmlNodeList = objXmlDocument.GetElementsByTagName("setting")
             ' Only the first setting element is read.
             For nodCounter = 0 To 0
