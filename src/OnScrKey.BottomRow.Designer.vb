@@ -8,7 +8,7 @@ Partial Class OnScrKey
     Friend WithEvents key59 As WdicKeyButton
     Friend WithEvents key61 As WdicKeyButton
     Friend WithEvents key47 As WdicKeyButton
-    Friend WithEvents RbNone As System.Windows.Forms.CheckBox
+    Friend WithEvents chOnTop As System.Windows.Forms.CheckBox
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
 
 End Class

@@ -6,7 +6,7 @@ Partial Class OnScrKey
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.RbNone = New System.Windows.Forms.CheckBox()
+        Me.chOnTop = New System.Windows.Forms.CheckBox()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.key61 = New writertool.WdicKeyButton()
         Me.key51 = New writertool.WdicKeyButton()
@@ -68,18 +68,18 @@ Partial Class OnScrKey
         Me.key1 = New writertool.WdicKeyButton()
         Me.SuspendLayout()
         '
-        'RbNone
+        'chOnTop
         '
-        Me.RbNone.AutoSize = True
-        Me.RbNone.Checked = True
-        Me.RbNone.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.RbNone.Font = New System.Drawing.Font("Arial Unicode MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RbNone.Location = New System.Drawing.Point(7, 173)
-        Me.RbNone.Name = "RbNone"
-        Me.RbNone.Size = New System.Drawing.Size(63, 19)
-        Me.RbNone.TabIndex = 65
-        Me.RbNone.Text = "On Top"
-        Me.RbNone.UseVisualStyleBackColor = True
+        Me.chOnTop.AutoSize = True
+        Me.chOnTop.Checked = True
+        Me.chOnTop.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chOnTop.Font = New System.Drawing.Font("Arial Unicode MS", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chOnTop.Location = New System.Drawing.Point(7, 173)
+        Me.chOnTop.Name = "chOnTop"
+        Me.chOnTop.Size = New System.Drawing.Size(63, 19)
+        Me.chOnTop.TabIndex = 65
+        Me.chOnTop.Text = "On Top"
+        Me.chOnTop.UseVisualStyleBackColor = True
         '
         'ComboBox1
         '
@@ -1141,7 +1141,7 @@ Partial Class OnScrKey
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.Controls.Add(Me.ComboBox1)
-        Me.Controls.Add(Me.RbNone)
+        Me.Controls.Add(Me.chOnTop)
         Me.Controls.Add(Me.key61)
         Me.Controls.Add(Me.key51)
         Me.Controls.Add(Me.key52)

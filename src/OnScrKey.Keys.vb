@@ -34,7 +34,7 @@ Partial Friend Class OnScrKey
     ''' get their labels.
     ''' </summary>
     Private Sub OnScrKey_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        RbNone.Checked = True
+        chOnTop.Checked = True
         RaiseEvent OntopOk(True)
         ' If the setting is none of the three names, MyFirstLanguage keeps whatever value it
         ' already had.

@@ -162,9 +162,9 @@ Partial Friend Class OnScrKey
         End If
 
     End Sub
-    Private Sub RbNone_CheckedChanged(sender As Object, e As System.EventArgs) Handles RbNone.CheckedChanged
+    Private Sub RbNone_CheckedChanged(sender As Object, e As System.EventArgs) Handles chOnTop.CheckedChanged
         ' Raised on both ticking and unticking; the host decides what to do with the value.
-        RaiseEvent OntopOk(RbNone.Checked)
+        RaiseEvent OntopOk(chOnTop.Checked)
 
     End Sub
 
