@@ -140,10 +140,10 @@ Module Accessibility
         accObj.Selection = pAccessible.accSelection
         accObj.Parent = pAccessible.accParent
         ' accLocation returns left, top, width and height through its first four arguments. Each
-        ' call keeps one pair and sends the other to literal zeros. Child id 0 selects the object
+        ' call keeps one pair and sends the other to literal zeros. CHILDID_SELF selects the object
         ' itself, while the calls further down pass vChild.
-        pAccessible.accLocation(accObj.Position.x, accObj.Position.y, 0, 0, 0)
-        pAccessible.accLocation(0, 0, accObj.Size.Width, accObj.Size.Height, 0)
+        pAccessible.accLocation(accObj.Position.x, accObj.Position.y, 0, 0, CHILDID_SELF)
+        pAccessible.accLocation(0, 0, accObj.Size.Width, accObj.Size.Height, CHILDID_SELF)
 
         pAccessible.accLocation(accObj.ItemPosition.x, accObj.ItemPosition.y, 0, 0, vChild)
         pAccessible.accLocation(0, 0, accObj.ItemSize.Width, accObj.ItemSize.Height, vChild)
@@ -222,9 +222,9 @@ Module Accessibility
             AccessObjects(i3).State = FormControls(i3).accState
             AccessObjects(i3).Selection = FormControls(i3).accSelection
             AccessObjects(i3).Parent = FormControls(i3).accParent
-            ' Child id 0 reads each control's own bounds in screen pixels.
-            FormControls(i3).accLocation(AccessObjects(i3).Position.x, AccessObjects(i3).Position.y, 0, 0, 0)
-            FormControls(i3).accLocation(0, 0, AccessObjects(i3).Size.Width, AccessObjects(i3).Size.Height, 0)
+            ' CHILDID_SELF reads each control's own bounds in screen pixels.
+            FormControls(i3).accLocation(AccessObjects(i3).Position.x, AccessObjects(i3).Position.y, 0, 0, CHILDID_SELF)
+            FormControls(i3).accLocation(0, 0, AccessObjects(i3).Size.Width, AccessObjects(i3).Size.Height, CHILDID_SELF)
         Next
         ' exit and return the FormControls array
         pAccessForm = Nothing
