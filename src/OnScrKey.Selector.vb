@@ -162,7 +162,7 @@ Partial Friend Class OnScrKey
         End If
 
     End Sub
-    Private Sub RbNone_CheckedChanged(sender As Object, e As System.EventArgs) Handles chOnTop.CheckedChanged
+    Private Sub chOnTop_CheckedChanged(sender As Object, e As System.EventArgs) Handles chOnTop.CheckedChanged
         ' Raised on both ticking and unticking; the host decides what to do with the value.
         RaiseEvent OntopOk(chOnTop.Checked)
 
